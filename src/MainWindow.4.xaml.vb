@@ -1,0 +1,6 @@
+Imports System.Windows.Media.Animation
+
+Partial Public Class MainWindow
+    Inherits System.Windows.Window
+
+End Class

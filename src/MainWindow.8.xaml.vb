@@ -1,0 +1,10 @@
+Imports Microsoft.Win32
+Imports System.Windows
+Imports System.Windows.Shapes
+Imports System.Windows.Controls
+Imports System.IO
+Imports System.Windows.Media.Effects
+
+Partial Public Class MainWindow
+    Inherits Window
+End Class
