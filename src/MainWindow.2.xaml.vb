@@ -446,7 +446,7 @@ Partial Public Class MainWindow
     End Sub
 #End Region
 
-    Private Sub MainWindow_Loaded(sender As Object, e As System.Windows.RoutedEventArgs) Handles MyBase.Loaded
+    Private Sub Window_Loaded(sender As Object, e As System.Windows.RoutedEventArgs)
         Y_Pos = Canvas.GetTop(Avalona)
     End Sub
 

@@ -84,7 +84,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_36 As System.Windows.Shapes.Path
     Friend WithEvents Path_37 As System.Windows.Shapes.Path
     Friend WithEvents Path_38 As System.Windows.Shapes.Path
-    Friend WithEvents Rectangle As System.Windows.Shapes.Rectangle
     Friend WithEvents Path_39 As System.Windows.Shapes.Path
     Friend WithEvents Rectangle_17 As System.Windows.Shapes.Rectangle
     Friend WithEvents Path_54 As System.Windows.Shapes.Path

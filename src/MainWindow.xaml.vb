@@ -1,12 +1,11 @@
 Imports System.Windows.Media
 
-<Microsoft.VisualBasic.CompilerServices.DesignerGenerated(), System.CodeDom.Compiler.GeneratedCode("PresentationBuildTasks", "4.0.0.0")>
 Partial Public Class MainWindow
     Inherits Global.System.Windows.Window
     Implements Global.System.Windows.Markup.IComponentConnector
 
     ''' <summary>
-    ''' These 17 fields are private, since Dim at class level means Private in Visual Basic. The
+    ''' These 16 fields are private, since Dim at class level means Private in Visual Basic. The
     ''' single "As RotateTransform" at the end applies to every name in the list: a name inserted
     ''' with its own As clause changes the type only of itself and of the names before it back to
     ''' the previous As clause. None is created here, so each field is Nothing until assigned, and
@@ -18,16 +17,7 @@ Partial Public Class MainWindow
     Dim RhtHindLeg_A_Tr, RhtHindLeg_B_Tr, RhtHindLeg_C_Tr, RhtHindPawTr,
     LeftHindLeg_A_Tr, LeftHindLeg_B_Tr, LeftHindLeg_C_Tr, LeftHindPawTr,
     RhtForeLeg_A_Tr, RhtForeLeg_B_Tr, RhtForeLeg_C_Tr, RhtForePawTr,
-    LeftForeLeg_A_Tr, LeftForeLeg_B_Tr, LeftForeLeg_C_Tr, LeftForePawTr,
-                 TreadmillRedTr As RotateTransform
-
-    ''' <summary>
-    ''' All three flags are Boolean, because the trailing "As Boolean" also covers
-    ''' MoveRhtLegBackwards. Each starts as False, so before any assignment they read as not focused
-    ''' on the right hind leg and not moving backwards.
-    ''' </summary>
-    Dim FocusOnRightHind As Boolean,
-         MoveRhtLegBackwards, MoveLeftLegBackwards As Boolean
+    LeftForeLeg_A_Tr, LeftForeLeg_B_Tr, LeftForeLeg_C_Tr, LeftForePawTr As RotateTransform
 
     ''' <summary>
     ''' Starts at 0.0. As a Double it never throws on overflow: sums past about 1.8E308 become
@@ -71,11 +61,6 @@ Partial Public Class MainWindow
     Friend WithEvents BgrndRct5 As Global.System.Windows.Shapes.Rectangle
 
     '''<summary>
-    '''Avalona Name.
-    '''</summary>
-    Friend WithEvents Avalona As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''AvalonaGrid Name.
     '''</summary>
     Friend WithEvents AvalonaGrid As Global.System.Windows.Controls.Grid
@@ -94,11 +79,6 @@ Partial Public Class MainWindow
     '''LH_A_Main Name.
     '''</summary>
     Friend WithEvents LH_A_Main As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
-    '''Path Name.
-    '''</summary>
-    Friend WithEvents Path As Global.System.Windows.Shapes.Path
 
     '''<summary>
     '''Path_0 Name.
@@ -2874,20 +2854,5 @@ Partial Public Class MainWindow
     '''MLabsLogo1 Name.
     '''</summary>
     Friend WithEvents MLabsLogo1 As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
-    '''Waller3 Name.
-    '''</summary>
-    Friend WithEvents Waller3 As Global.System.Windows.Shapes.Rectangle
-
-    '''<summary>
-    '''TellyShine Name.
-    '''</summary>
-    Friend WithEvents TellyShine As Global.System.Windows.Shapes.Path
-
-    ''' <summary>
-    ''' Starts as False and is set nowhere in this part of the class.
-    ''' </summary>
-    Private _contentLoaded As Boolean
 
 End Class
