@@ -189,6 +189,7 @@ Partial Public Class MainWindow
             LeftHindPawTr.Angle -= LeftHindLegPawShift4 * speed
 
             RhtForeLeg_A_Tr.Angle += RhtForeLeg_A_Shift4 * speed
+            RhtForeLeg_B_Tr.Angle += RhtForeLeg_B_Shift4 * speed
             RhtForeLeg_C_Tr.Angle += RhtForeLeg_C_Shift4 * speed
             RhtForePawTr.Angle -= RhtForeLegPawShift4 * speed
 

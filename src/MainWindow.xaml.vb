@@ -6,18 +6,18 @@ Partial Public Class MainWindow
 
     ''' <summary>
     ''' These 16 fields are private, since Dim at class level means Private in Visual Basic. The
-    ''' single "As RotateTransform" at the end applies to every name in the list: a name inserted
+    ''' single "As New RotateTransform" at the end applies to every name in the list: a name inserted
     ''' with its own As clause changes the type only of itself and of the names before it back to
-    ''' the previous As clause. None is created here, so each field is Nothing until assigned, and
-    ''' reading Angle or CenterX before then throws NullReferenceException. RotateTransform.Angle is
-    ''' in degrees, and in WPF's y-down coordinates a positive angle turns clockwise on screen. The
-    ''' pivot is CenterX/CenterY in the target's own coordinates and defaults to (0, 0), its
-    ''' top-left corner. A pivot left at the default swings a shape about its corner, not a joint.
+    ''' the previous As clause. Each name gets its own transform, created here at angle 0.
+    ''' RotateTransform.Angle is in degrees, and in WPF's y-down coordinates a positive angle turns
+    ''' clockwise on screen. The pivot is CenterX/CenterY in the target's own coordinates and
+    ''' defaults to (0, 0), its top-left corner. A pivot left at the default swings a shape about its
+    ''' corner, not a joint, so each part in MainWindow.xaml sets its RenderTransformOrigin there.
     ''' </summary>
     Dim RhtHindLeg_A_Tr, RhtHindLeg_B_Tr, RhtHindLeg_C_Tr, RhtHindPawTr,
     LeftHindLeg_A_Tr, LeftHindLeg_B_Tr, LeftHindLeg_C_Tr, LeftHindPawTr,
     RhtForeLeg_A_Tr, RhtForeLeg_B_Tr, RhtForeLeg_C_Tr, RhtForePawTr,
-    LeftForeLeg_A_Tr, LeftForeLeg_B_Tr, LeftForeLeg_C_Tr, LeftForePawTr As RotateTransform
+    LeftForeLeg_A_Tr, LeftForeLeg_B_Tr, LeftForeLeg_C_Tr, LeftForePawTr As New RotateTransform
 
     ''' <summary>
     ''' Starts at 0.0. As a Double it never throws on overflow: sums past about 1.8E308 become
@@ -64,11 +64,6 @@ Partial Public Class MainWindow
     '''AvalonaGrid Name.
     '''</summary>
     Friend WithEvents AvalonaGrid As Global.System.Windows.Controls.Grid
-
-    '''<summary>
-    '''LeftHindLeg_A Name.
-    '''</summary>
-    Friend WithEvents LeftHindLeg_A As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''LH_A Name.
@@ -124,11 +119,6 @@ Partial Public Class MainWindow
     '''Ellipse_13 Name.
     '''</summary>
     Friend WithEvents Ellipse_13 As Global.System.Windows.Shapes.Ellipse
-
-    '''<summary>
-    '''LeftHindLeg_B Name.
-    '''</summary>
-    Friend WithEvents LeftHindLeg_B As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''LH_B Name.
@@ -251,11 +241,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_32 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''LeftHindLeg_C Name.
-    '''</summary>
-    Friend WithEvents LeftHindLeg_C As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''LH_C_Main Name.
     '''</summary>
     Friend WithEvents LH_C_Main As Global.System.Windows.Controls.Viewbox
@@ -359,11 +344,6 @@ Partial Public Class MainWindow
     '''Path_49 Name.
     '''</summary>
     Friend WithEvents Path_49 As Global.System.Windows.Shapes.Path
-
-    '''<summary>
-    '''LeftHindLegPaw Name.
-    '''</summary>
-    Friend WithEvents LeftHindLegPaw As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''LH_Paw Name.
@@ -531,11 +511,6 @@ Partial Public Class MainWindow
     Friend WithEvents Section_B As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
-    '''LeftForeLeg_A Name.
-    '''</summary>
-    Friend WithEvents LeftForeLeg_A As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''LF_A_Main Name.
     '''</summary>
     Friend WithEvents LF_A_Main As Global.System.Windows.Controls.Viewbox
@@ -616,11 +591,6 @@ Partial Public Class MainWindow
     Friend WithEvents Ellipse_88 As Global.System.Windows.Shapes.Ellipse
 
     '''<summary>
-    '''LeftForeLeg_B Name.
-    '''</summary>
-    Friend WithEvents LeftForeLeg_B As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''LF_B_Main Name.
     '''</summary>
     Friend WithEvents LF_B_Main As Global.System.Windows.Controls.Viewbox
@@ -646,11 +616,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_92 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''LeftForeLeg_C Name.
-    '''</summary>
-    Friend WithEvents LeftForeLeg_C As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''LF_C_Main Name.
     '''</summary>
     Friend WithEvents LF_C_Main As Global.System.Windows.Controls.Viewbox
@@ -669,11 +634,6 @@ Partial Public Class MainWindow
     '''Path_95 Name.
     '''</summary>
     Friend WithEvents Path_95 As Global.System.Windows.Shapes.Path
-
-    '''<summary>
-    '''LeftForeLegPaw Name.
-    '''</summary>
-    Friend WithEvents LeftForeLegPaw As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''LF_Paw Name.
@@ -1081,11 +1041,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_169 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''RightForeLeg_A Name.
-    '''</summary>
-    Friend WithEvents RightForeLeg_A As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''RF_A_Main_170 Name.
     '''</summary>
     Friend WithEvents RF_A_Main_170 As Global.System.Windows.Controls.Viewbox
@@ -1256,11 +1211,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_200 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''RightForeLeg_B Name.
-    '''</summary>
-    Friend WithEvents RightForeLeg_B As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''RF_B_Main Name.
     '''</summary>
     Friend WithEvents RF_B_Main As Global.System.Windows.Controls.Viewbox
@@ -1326,11 +1276,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_210 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''RightForeLeg_C Name.
-    '''</summary>
-    Friend WithEvents RightForeLeg_C As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''RF_C_Main Name.
     '''</summary>
     Friend WithEvents RF_C_Main As Global.System.Windows.Controls.Viewbox
@@ -1364,11 +1309,6 @@ Partial Public Class MainWindow
     '''Path_216 Name.
     '''</summary>
     Friend WithEvents Path_216 As Global.System.Windows.Shapes.Path
-
-    '''<summary>
-    '''RightForeLegPaw Name.
-    '''</summary>
-    Friend WithEvents RightForeLegPaw As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''RF_Paw Name.
@@ -1656,11 +1596,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_269 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''RightHindLeg_A Name.
-    '''</summary>
-    Friend WithEvents RightHindLeg_A As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''RH_A Name.
     '''</summary>
     Friend WithEvents RH_A As Global.System.Windows.Controls.Viewbox
@@ -1841,11 +1776,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_302 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''RightHindLeg_B Name.
-    '''</summary>
-    Friend WithEvents RightHindLeg_B As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''RH_B Name.
     '''</summary>
     Friend WithEvents RH_B As Global.System.Windows.Controls.Viewbox
@@ -1986,11 +1916,6 @@ Partial Public Class MainWindow
     Friend WithEvents Path_325 As Global.System.Windows.Shapes.Path
 
     '''<summary>
-    '''RightHindLeg_C Name.
-    '''</summary>
-    Friend WithEvents RightHindLeg_C As Global.System.Windows.Controls.Viewbox
-
-    '''<summary>
     '''RH_C_Main Name.
     '''</summary>
     Friend WithEvents RH_C_Main As Global.System.Windows.Controls.Viewbox
@@ -2129,11 +2054,6 @@ Partial Public Class MainWindow
     '''Path_351 Name.
     '''</summary>
     Friend WithEvents Path_351 As Global.System.Windows.Shapes.Path
-
-    '''<summary>
-    '''RightHindLegPaw Name.
-    '''</summary>
-    Friend WithEvents RightHindLegPaw As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''RH_Paw Name.
@@ -2284,11 +2204,6 @@ Partial Public Class MainWindow
     '''TM_C4 Name.
     '''</summary>
     Friend WithEvents TM_C4 As Global.System.Windows.Shapes.Ellipse
-
-    '''<summary>
-    '''TreadmillRedGroup Name.
-    '''</summary>
-    Friend WithEvents TreadmillRedGroup As Global.System.Windows.Controls.Viewbox
 
     '''<summary>
     '''TR_Rct1 Name.
