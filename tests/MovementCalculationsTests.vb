@@ -13,7 +13,7 @@ Public Class MovementCalculationsTests
         Dim spans As Double() = {RhtHindLeg_A_Angles(0), Phase2Shift, Phase3Shift, Phase4Shift, Phase5Shift}
         Dim fields = GetType(MovementCalculations).GetFields(BindingFlags.Public Or BindingFlags.Static)
         Dim checkedRatios = 0
-        For Each ratio In fields.Where(Function(f) f.Name Like "*Shift#" AndAlso Not f.Name.StartsWith("Phase"))
+        For Each ratio In fields.Where(Function(f) f.Name Like "*Shift#")
             Dim phase = CInt(ratio.Name.Substring(ratio.Name.Length - 1))
             Dim table = CType(fields.Single(Function(f) f.Name = ratio.Name.Substring(0, ratio.Name.Length - 6) & "Angles").GetValue(Nothing), Integer())
             Dim change As Double = table(phase - 1) - If(phase = 1, 0, table(phase - 2))
