@@ -1,6 +1,0 @@
-Imports System.Windows.Media.Animation
-
-Partial Public Class MainWindow
-    Inherits System.Windows.Window
-
-End Class
