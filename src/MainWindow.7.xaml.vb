@@ -1,7 +1,0 @@
-Imports System.IO
-Imports System.Windows.Threading
-
-Partial Public Class MainWindow
-    Inherits System.Windows.Window
-
-End Class
